@@ -23,7 +23,7 @@ Public Class ProgramTests
                         End Sub)
         Assert.Equal("KCAI_Ⅳ Ver1.0 (c)T.Example", splash.Text)
         Assert.Equal(FormStartPosition.CenterScreen, splash.StartPosition)
-        Assert.NotNull(splash.Icon)
+        Assert.NotSame(New Form().Icon, splash.Icon)
         Assert.Equal(New Drawing.Size(350, 440), picture.Size)
     End Sub
 
